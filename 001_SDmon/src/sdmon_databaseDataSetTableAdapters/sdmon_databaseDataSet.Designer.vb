@@ -1,6 +1,488 @@
 Option Strict Off
 Option Explicit On
 
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("sdmon_databaseDataSet"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class sdmon_databaseDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Private tableecus As ecusDataTable
+    
+    Private tablefuncs As funcsDataTable
+    
+    Private tablefunc_maps As func_mapsDataTable
+    
+    Private tablefunc_factors As func_factorsDataTable
+    
+    Private tablefunc_runtime As func_runtimeDataTable
+    
+    Private tabledtcs As dtcsDataTable
+    
+    Private tableecu_dtcs As ecu_dtcsDataTable
+    
+    Private tableflags As flagsDataTable
+    
+    Private tableflag_maps As flag_mapsDataTable
+    
+    Private tableparameters As parametersDataTable
+    
+    Private tablev_ecus1 As v_ecus1DataTable
+    
+    Private tablev_dtcs As v_dtcsDataTable
+    
+    Private tablev_flags As v_flagsDataTable
+    
+    Private tablev_funcs_all As v_funcs_allDataTable
+    
+    Private tablev_funcs_ref As v_funcs_refDataTable
+    
+    Private tablev_funcs_log As v_funcs_logDataTable
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.DataSetName = "sdmon_databaseDataSet"
+        Me.tableecus = New ecusDataTable()
+        MyBase.Tables.Add(Me.tableecus)
+        Me.tablefuncs = New funcsDataTable()
+        MyBase.Tables.Add(Me.tablefuncs)
+        Me.tablefunc_maps = New func_mapsDataTable()
+        MyBase.Tables.Add(Me.tablefunc_maps)
+        Me.tablefunc_factors = New func_factorsDataTable()
+        MyBase.Tables.Add(Me.tablefunc_factors)
+        Me.tablefunc_runtime = New func_runtimeDataTable()
+        MyBase.Tables.Add(Me.tablefunc_runtime)
+        Me.tabledtcs = New dtcsDataTable()
+        MyBase.Tables.Add(Me.tabledtcs)
+        Me.tableecu_dtcs = New ecu_dtcsDataTable()
+        MyBase.Tables.Add(Me.tableecu_dtcs)
+        Me.tableflags = New flagsDataTable()
+        MyBase.Tables.Add(Me.tableflags)
+        Me.tableflag_maps = New flag_mapsDataTable()
+        MyBase.Tables.Add(Me.tableflag_maps)
+        Me.tableparameters = New parametersDataTable()
+        MyBase.Tables.Add(Me.tableparameters)
+        Me.tablev_ecus1 = New v_ecus1DataTable()
+        MyBase.Tables.Add(Me.tablev_ecus1)
+        Me.tablev_dtcs = New v_dtcsDataTable()
+        MyBase.Tables.Add(Me.tablev_dtcs)
+        Me.tablev_flags = New v_flagsDataTable()
+        MyBase.Tables.Add(Me.tablev_flags)
+        Me.tablev_funcs_all = New v_funcs_allDataTable()
+        MyBase.Tables.Add(Me.tablev_funcs_all)
+        Me.tablev_funcs_ref = New v_funcs_refDataTable()
+        MyBase.Tables.Add(Me.tablev_funcs_ref)
+        Me.tablev_funcs_log = New v_funcs_logDataTable()
+        MyBase.Tables.Add(Me.tablev_funcs_log)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public ReadOnly Property ecus() As ecusDataTable
+        Get
+            Return Me.tableecus
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public ReadOnly Property funcs() As funcsDataTable
+        Get
+            Return Me.tablefuncs
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public ReadOnly Property func_maps() As func_mapsDataTable
+        Get
+            Return Me.tablefunc_maps
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public ReadOnly Property func_factors() As func_factorsDataTable
+        Get
+            Return Me.tablefunc_factors
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public ReadOnly Property func_runtime() As func_runtimeDataTable
+        Get
+            Return Me.tablefunc_runtime
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public ReadOnly Property dtcs() As dtcsDataTable
+        Get
+            Return Me.tabledtcs
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public ReadOnly Property ecu_dtcs() As ecu_dtcsDataTable
+        Get
+            Return Me.tableecu_dtcs
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public ReadOnly Property flags() As flagsDataTable
+        Get
+            Return Me.tableflags
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public ReadOnly Property flag_maps() As flag_mapsDataTable
+        Get
+            Return Me.tableflag_maps
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public ReadOnly Property parameters() As parametersDataTable
+        Get
+            Return Me.tableparameters
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public ReadOnly Property v_ecus1() As v_ecus1DataTable
+        Get
+            Return Me.tablev_ecus1
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public ReadOnly Property v_dtcs() As v_dtcsDataTable
+        Get
+            Return Me.tablev_dtcs
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public ReadOnly Property v_flags() As v_flagsDataTable
+        Get
+            Return Me.tablev_flags
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public ReadOnly Property v_funcs_all() As v_funcs_allDataTable
+        Get
+            Return Me.tablev_funcs_all
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public ReadOnly Property v_funcs_ref() As v_funcs_refDataTable
+        Get
+            Return Me.tablev_funcs_ref
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public ReadOnly Property v_funcs_log() As v_funcs_logDataTable
+        Get
+            Return Me.tablev_funcs_log
+        End Get
+    End Property
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class ecusDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("ecus")
+            Me.Columns.Add("ecu_id", GetType(String))
+            Me.Columns.Add("ecu_desc", GetType(String))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class funcsDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("funcs")
+            Me.Columns.Add("func_id", GetType(String))
+            Me.Columns.Add("func_desc", GetType(String))
+            Me.Columns.Add("func_number", GetType(Integer))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class func_mapsDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("func_maps")
+            Me.Columns.Add("ecu_id", GetType(String))
+            Me.Columns.Add("func_id", GetType(String))
+            Me.Columns.Add("func_addr", GetType(Integer))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class func_factorsDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("func_factors")
+            Me.Columns.Add("ecu_id", GetType(String))
+            Me.Columns.Add("func_id", GetType(String))
+            Me.Columns.Add("scale", GetType(Double))
+            Me.Columns.Add("offset", GetType(Double))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class func_runtimeDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("func_runtime")
+            Me.Columns.Add("func_id", GetType(String))
+            Me.Columns.Add("refresh", GetType(Boolean))
+            Me.Columns.Add("log", GetType(Boolean))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class dtcsDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("dtcs")
+            Me.Columns.Add("dtc_id", GetType(Integer))
+            Me.Columns.Add("dtc_code", GetType(String))
+            Me.Columns.Add("dtc_desc", GetType(String))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class ecu_dtcsDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("ecu_dtcs")
+            Me.Columns.Add("ecu_id", GetType(Integer))
+            Me.Columns.Add("dtc_id", GetType(Integer))
+            Me.Columns.Add("pattern_pos", GetType(Integer))
+            Me.Columns.Add("byte_num", GetType(Integer))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class flagsDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("flags")
+            Me.Columns.Add("flag_id", GetType(Integer))
+            Me.Columns.Add("flag_desc", GetType(String))
+            Me.Columns.Add("val_0", GetType(String))
+            Me.Columns.Add("val_1", GetType(String))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class flag_mapsDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("flag_maps")
+            Me.Columns.Add("ecu_id", GetType(String))
+            Me.Columns.Add("func_id", GetType(String))
+            Me.Columns.Add("bit#", GetType(Integer))
+            Me.Columns.Add("flag_id", GetType(String))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class parametersDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("parameters")
+            Me.Columns.Add("parameter_name", GetType(String))
+            Me.Columns.Add("value", GetType(String))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class v_ecus1DataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("v_ecus1")
+            Me.Columns.Add("ecu_id", GetType(String))
+            Me.Columns.Add("Expr1", GetType(String))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class v_dtcsDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("v_dtcs")
+            Me.Columns.Add("dtc_code", GetType(String))
+            Me.Columns.Add("dtc_desc", GetType(String))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class v_flagsDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("v_flags")
+            Me.Columns.Add("flag_desc", GetType(String))
+            Me.Columns.Add("val_0", GetType(String))
+            Me.Columns.Add("val_1", GetType(String))
+            Me.Columns.Add("func_number", GetType(Integer))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class v_funcs_allDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("v_funcs_all")
+            Me.Columns.Add("func_number", GetType(Integer))
+            Me.Columns.Add("func_id", GetType(String))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class v_funcs_refDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("v_funcs_ref")
+            Me.Columns.Add("func_id", GetType(String))
+            Me.Columns.Add("func_number", GetType(Integer))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class v_funcs_logDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("v_funcs_log")
+            Me.Columns.Add("func_id", GetType(String))
+            Me.Columns.Add("func_number", GetType(Integer))
+        End Sub
+    End Class
+    
+End Class
 Namespace sdmon_databaseDataSetTableAdapters
     
     '''<summary>
