@@ -145,4 +145,78 @@ Partial Public Class Form_sdmon
     Dim WheelCal As Single
     Dim lb As Byte
     Dim ub As Byte
+
+    Private Sub Form_sdmon_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The tables that the Tables tab shows, and the ECU list.
+        FillGrid(Me.EcusDataGridView, Sub() Me.EcusTableAdapter.Fill(Me.Sdmon_databaseDataSet.ecus))
+        FillGrid(Me.FuncsDataGridView, Sub() Me.FuncsTableAdapter.Fill(Me.Sdmon_databaseDataSet.funcs))
+        FillGrid(Me.Func_mapsDataGridView, Sub() Me.Func_mapsTableAdapter.Fill(Me.Sdmon_databaseDataSet.func_maps))
+        FillGrid(Me.DtcsDataGridView, Sub() Me.DtcsTableAdapter.Fill(Me.Sdmon_databaseDataSet.dtcs))
+        FillGrid(Me.Ecu_dtcsDataGridView, Sub() Me.Ecu_dtcsTableAdapter.Fill(Me.Sdmon_databaseDataSet.ecu_dtcs))
+        FillGrid(Me.Func_factorsDataGridView, Sub() Me.Func_factorsTableAdapter.Fill(Me.Sdmon_databaseDataSet.func_factors))
+        FillGrid(Me.Func_runtimeDataGridView, Sub() Me.Func_runtimeTableAdapter.Fill(Me.Sdmon_databaseDataSet.func_runtime))
+        FillGrid(Me.FlagsDataGridView, Sub() Me.FlagsTableAdapter.Fill(Me.Sdmon_databaseDataSet.flags))
+        FillGrid(Me.Flag_mapsDataGridView, Sub() Me.Flag_mapsTableAdapter.Fill(Me.Sdmon_databaseDataSet.flag_maps))
+        Me.V_ecus1TableAdapter.Fill(Me.Sdmon_databaseDataSet.v_ecus1)
+    End Sub
+
+    ''' <summary>
+    ''' Fills the table that a grid shows. The grid is unbound meanwhile: under Mono a grid bound
+    ''' while its table fills starts new rows of its own and keeps showing stale ones.
+    ''' </summary>
+    Private Sub FillGrid(ByVal grid As DataGridView, ByVal fill As Action)
+        Dim source As Object = grid.DataSource
+        grid.DataSource = Nothing
+        fill()
+        grid.DataSource = source
+    End Sub
+
+    Private Sub Button_commitfunc_maps_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_commitfunc_maps.Click
+        Me.Func_mapsBindingSource.EndEdit()
+        Me.Func_mapsTableAdapter.Update(Me.Sdmon_databaseDataSet.func_maps)
+    End Sub
+
+    Private Sub Button_refreshfunc_maps_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_refreshfunc_maps.Click
+        FillGrid(Me.Func_mapsDataGridView, Sub() Me.Func_mapsTableAdapter.Fill(Me.Sdmon_databaseDataSet.func_maps))
+    End Sub
+
+    Private Sub Button_commitecu_dtcs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_commitecu_dtcs.Click
+        Me.Ecu_dtcsBindingSource.EndEdit()
+        Me.Ecu_dtcsTableAdapter.Update(Me.Sdmon_databaseDataSet.ecu_dtcs)
+    End Sub
+
+    Private Sub Button_refreshecu_dtcs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_refreshecu_dtcs.Click
+        FillGrid(Me.Ecu_dtcsDataGridView, Sub() Me.Ecu_dtcsTableAdapter.Fill(Me.Sdmon_databaseDataSet.ecu_dtcs))
+    End Sub
+
+    Private Sub Button_commitfactors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_commitfactors.Click
+        Me.Func_factorsBindingSource.EndEdit()
+        Me.Func_factorsTableAdapter.Update(Me.Sdmon_databaseDataSet.func_factors)
+    End Sub
+
+    Private Sub Button_refreshfactors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_refreshfactors.Click
+        FillGrid(Me.Func_factorsDataGridView, Sub() Me.Func_factorsTableAdapter.Fill(Me.Sdmon_databaseDataSet.func_factors))
+    End Sub
+
+    Private Sub Button_commitruntime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_commitruntime.Click
+        Me.Func_runtimeBindingSource.EndEdit()
+        Me.Func_runtimeTableAdapter.Update(Me.Sdmon_databaseDataSet.func_runtime)
+    End Sub
+
+    Private Sub Button_refreshruntime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_refreshruntime.Click
+        FillGrid(Me.Func_runtimeDataGridView, Sub() Me.Func_runtimeTableAdapter.Fill(Me.Sdmon_databaseDataSet.func_runtime))
+    End Sub
+
+    Private Sub Button_commitflag_maps_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_commitflag_maps.Click
+        Me.Flag_mapsBindingSource.EndEdit()
+        Me.Flag_mapsTableAdapter.Update(Me.Sdmon_databaseDataSet.flag_maps)
+    End Sub
+
+    Private Sub Button_refreshflags_maps_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_refreshflags_maps.Click
+        FillGrid(Me.Flag_mapsDataGridView, Sub() Me.Flag_mapsTableAdapter.Fill(Me.Sdmon_databaseDataSet.flag_maps))
+    End Sub
+
+    Private Sub Button_closeprogram_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_closeprogram.Click
+        Me.Close()
+    End Sub
 End Class

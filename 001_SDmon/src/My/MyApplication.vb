@@ -15,6 +15,11 @@ Namespace My
             Return MyBase.OnUnhandledException(e)
         End Function
 
+        ' Handling the event is what hands an error in the main window's event handlers, such as a
+        ' Commit that breaks a key, on to OnUnhandledException; the report itself is made there.
+        Private Sub MyApplication_UnhandledException(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
+        End Sub
+
     End Class
 
 End Namespace
