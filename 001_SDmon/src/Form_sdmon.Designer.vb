@@ -833,6 +833,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel1.Controls.Add(Me.Button_closeport, 1, 6)
         Me.TableLayoutPanel1.Controls.Add(Me.Button_loaddefaults, 0, 7)
         Me.TableLayoutPanel1.AutoSize = True
+        Me.TableLayoutPanel1.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.TableLayoutPanel1.ColumnCount = 2
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
@@ -847,6 +848,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(231, 220)
         Me.TableLayoutPanel1.TabIndex = 0
         '
         'ComboBox_comports
@@ -982,6 +984,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel2.Controls.Add(Me.ComboBox_refreshrate, 1, 1)
         Me.TableLayoutPanel2.Controls.Add(Me.Button_detectecu, 0, 2)
         Me.TableLayoutPanel2.AutoSize = True
+        Me.TableLayoutPanel2.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.TableLayoutPanel2.ColumnCount = 2
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
@@ -991,6 +994,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel2.Size = New System.Drawing.Size(220, 83)
         Me.TableLayoutPanel2.TabIndex = 2
         '
         'Label_refreshrate
@@ -1281,6 +1285,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel4.Controls.Add(Me.Button_detecthardware, 0, 0)
         Me.TableLayoutPanel4.Controls.Add(Me.Label_detecthardware, 1, 0)
         Me.TableLayoutPanel4.AutoSize = True
+        Me.TableLayoutPanel4.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.TableLayoutPanel4.ColumnCount = 2
         Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
@@ -1288,6 +1293,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel4.Name = "TableLayoutPanel4"
         Me.TableLayoutPanel4.RowCount = 1
         Me.TableLayoutPanel4.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel4.Size = New System.Drawing.Size(204, 29)
         Me.TableLayoutPanel4.TabIndex = 0
         '
         'Label_detecthardware
@@ -1738,6 +1744,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel_livedata.Controls.Add(Me.Label_a49, 8, 10)
         Me.TableLayoutPanel_livedata.Controls.Add(Me.Label_v49, 9, 10)
         Me.TableLayoutPanel_livedata.AutoSize = True
+        Me.TableLayoutPanel_livedata.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.TableLayoutPanel_livedata.ColumnCount = 10
         Me.TableLayoutPanel_livedata.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.TableLayoutPanel_livedata.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
@@ -1763,6 +1770,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel_livedata.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel_livedata.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel_livedata.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel_livedata.Size = New System.Drawing.Size(475, 209)
         Me.TableLayoutPanel_livedata.TabIndex = 0
         '
         'Label_a2
@@ -3018,6 +3026,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel5.Controls.Add(Me.CheckBox_autostartref, 1, 3)
         Me.TableLayoutPanel5.Controls.Add(Me.Label_failedautostart, 0, 4)
         Me.TableLayoutPanel5.AutoSize = True
+        Me.TableLayoutPanel5.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.TableLayoutPanel5.ColumnCount = 3
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
@@ -3030,6 +3039,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel5.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel5.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel5.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel5.Size = New System.Drawing.Size(465, 120)
         Me.TableLayoutPanel5.TabIndex = 0
         '
         'TextBox_logmaxsize
@@ -4096,6 +4106,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel7.Controls.Add(Me.Label_f49, 8, 10)
         Me.TableLayoutPanel7.Controls.Add(Me.Label_rv49, 9, 10)
         Me.TableLayoutPanel7.AutoSize = True
+        Me.TableLayoutPanel7.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.TableLayoutPanel7.ColumnCount = 10
         Me.TableLayoutPanel7.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.TableLayoutPanel7.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
@@ -4121,6 +4132,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel7.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel7.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel7.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel7.Size = New System.Drawing.Size(675, 209)
         Me.TableLayoutPanel7.TabIndex = 1
         '
         'Label_rpm
@@ -4333,12 +4345,14 @@ Partial Class Form_sdmon
         '
         Me.TableLayoutPanel_csvlabels.Controls.Add(Me.Label_csvfunctions, 0, 0)
         Me.TableLayoutPanel_csvlabels.AutoSize = True
+        Me.TableLayoutPanel_csvlabels.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.TableLayoutPanel_csvlabels.ColumnCount = 1
         Me.TableLayoutPanel_csvlabels.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.TableLayoutPanel_csvlabels.Location = New System.Drawing.Point(6, 19)
         Me.TableLayoutPanel_csvlabels.Name = "TableLayoutPanel_csvlabels"
         Me.TableLayoutPanel_csvlabels.RowCount = 1
         Me.TableLayoutPanel_csvlabels.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel_csvlabels.Size = New System.Drawing.Size(35, 19)
         Me.TableLayoutPanel_csvlabels.TabIndex = 0
         '
         'Button_updatechart
@@ -4387,12 +4401,14 @@ Partial Class Form_sdmon
         '
         Me.TableLayoutPanel_livelabels.Controls.Add(Me.Label_livefunctions, 0, 0)
         Me.TableLayoutPanel_livelabels.AutoSize = True
+        Me.TableLayoutPanel_livelabels.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.TableLayoutPanel_livelabels.ColumnCount = 1
         Me.TableLayoutPanel_livelabels.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.TableLayoutPanel_livelabels.Location = New System.Drawing.Point(6, 19)
         Me.TableLayoutPanel_livelabels.Name = "TableLayoutPanel_livelabels"
         Me.TableLayoutPanel_livelabels.RowCount = 1
         Me.TableLayoutPanel_livelabels.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel_livelabels.Size = New System.Drawing.Size(35, 19)
         Me.TableLayoutPanel_livelabels.TabIndex = 0
         '
         'Label_livefunctions
@@ -4554,6 +4570,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel3.Controls.Add(Me.TextBox_dragarea, 1, 9)
         Me.TableLayoutPanel3.Controls.Add(Me.Label_defdragarea, 2, 9)
         Me.TableLayoutPanel3.AutoSize = True
+        Me.TableLayoutPanel3.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.TableLayoutPanel3.ColumnCount = 3
         Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
@@ -4571,6 +4588,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel3.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel3.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel3.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel3.Size = New System.Drawing.Size(299, 253)
         Me.TableLayoutPanel3.TabIndex = 0
         '
         'Label_dynovalue
@@ -4866,6 +4884,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel6.Controls.Add(Me.TextBox_free8, 9, 1)
         Me.TableLayoutPanel6.Controls.Add(Me.TextBox_freechksum, 10, 1)
         Me.TableLayoutPanel6.AutoSize = True
+        Me.TableLayoutPanel6.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.TableLayoutPanel6.ColumnCount = 11
         Me.TableLayoutPanel6.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.TableLayoutPanel6.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
@@ -4883,6 +4902,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel6.RowCount = 2
         Me.TableLayoutPanel6.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel6.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel6.Size = New System.Drawing.Size(726, 45)
         Me.TableLayoutPanel6.TabIndex = 0
         '
         'Label_freechksum
@@ -5063,6 +5083,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel_smallgauges.Controls.Add(Me.NeedleGauge_maf, 2, 2)
         Me.TableLayoutPanel_smallgauges.Controls.Add(Me.NeedleGauge_targetidle, 3, 2)
         Me.TableLayoutPanel_smallgauges.AutoSize = True
+        Me.TableLayoutPanel_smallgauges.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.TableLayoutPanel_smallgauges.ColumnCount = 4
         Me.TableLayoutPanel_smallgauges.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.TableLayoutPanel_smallgauges.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
@@ -5074,6 +5095,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel_smallgauges.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel_smallgauges.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel_smallgauges.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel_smallgauges.Size = New System.Drawing.Size(464, 348)
         Me.TableLayoutPanel_smallgauges.TabIndex = 2
         '
         'CheckBox_autostartlog
@@ -5183,6 +5205,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel8.Controls.Add(Me.RadioButton_carea, 1, 1)
         Me.TableLayoutPanel8.Controls.Add(Me.RadioButton_cstepline, 2, 1)
         Me.TableLayoutPanel8.AutoSize = True
+        Me.TableLayoutPanel8.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.TableLayoutPanel8.ColumnCount = 3
         Me.TableLayoutPanel8.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.TableLayoutPanel8.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
@@ -5192,6 +5215,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel8.RowCount = 2
         Me.TableLayoutPanel8.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel8.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel8.Size = New System.Drawing.Size(243, 46)
         Me.TableLayoutPanel8.TabIndex = 0
         '
         'RadioButton_ccolumn
