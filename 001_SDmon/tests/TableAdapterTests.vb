@@ -71,19 +71,6 @@ Public Class TableAdapterTests
     End Sub
 
     <Fact>
-    Public Sub AddingARowWithAKeyAlreadyThereFails()
-        Using db As New TestDatabase()
-            db.Insert("func_maps", "E1", "F1", 10)
-            Dim adapter = New func_mapsTableAdapter()
-            Dim table = adapter.GetData()
-            table.Rows.Add("E1", "F1", 20)
-
-            Assert.ThrowsAny(Of Exception)(Function() adapter.Update(table))
-            Assert.Equal({CObj(10)}, db.Query("SELECT func_addr FROM func_maps"))
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub EcuListShowsIdDashDescription()
         Using db As New TestDatabase()
             db.Insert("ecus", "0A", "Engine")

@@ -23,30 +23,6 @@ Namespace System.Data.SqlServerCe
         Public Overrides Property DesignTimeVisible As Boolean
         Public Overrides Property UpdatedRowSource As UpdateRowSource = UpdateRowSource.None
 
-        Public Shadows Property Connection As SqlCeConnection
-            Get
-                Return _connection
-            End Get
-            Set(value As SqlCeConnection)
-                _connection = value
-            End Set
-        End Property
-
-        Public Shadows Property Transaction As SqlCeTransaction
-            Get
-                Return _transaction
-            End Get
-            Set(value As SqlCeTransaction)
-                _transaction = value
-            End Set
-        End Property
-
-        Public Shadows ReadOnly Property Parameters As SqlCeParameterCollection
-            Get
-                Return _parameters
-            End Get
-        End Property
-
         Protected Overrides Property DbConnection As DbConnection
             Get
                 Return _connection
