@@ -36,7 +36,7 @@ namespace Prinelix.LinearGauge
 
         [DescriptionAttribute("############")]
         [CategoryAttribute("#######")]
-        [DefaultValueAttribute(1f)]
+        [DefaultValueAttribute(100)]
         public int LengthPct
         {
             get

@@ -298,8 +298,9 @@ namespace Prinelix.LinearGauge
 					float Width = (this.Width - this.Spacings.Left - this.Spacings.Right) * (Math.Abs(m_Value - PrevValue) / (m_Max - m_Min));
 					float Height = (this.Height - m_Spacings.Top - this.Spacings.Bottom) * m_BarFormat.m_ThicknessPct;
 					// Moves the strip right by the distance of the zero point from the left edge
-					// when MinValue is negative. With MinValue 0 it adds nothing.
-					float Adjustment = System.Math.Abs(m_Min) / (m_Max - m_Min) * (this.Width - this.Spacings.Left - this.Spacings.Right);
+					// when MinValue is negative, and left when it is positive. With MinValue 0 it
+					// adds nothing.
+					float Adjustment = -m_Min / (m_Max - m_Min) * (this.Width - this.Spacings.Left - this.Spacings.Right);
 					// The rectangle is widened by 3 pixels on every side, so in the example it
 					// runs from x 83 with a width of 120. This covers anti-aliased edge pixels.
 					Rectangle Rect = new Rectangle((int)(XPosValue - 3f + Adjustment), (int)YPosValue - 3, (int)Width + 6, (int)Height + 6);
@@ -310,9 +311,13 @@ namespace Prinelix.LinearGauge
 					// Order matters here. First invalidate the old needle area, then recompute the
 					// path, then invalidate the new area. Otherwise a copy of the old needle would
 					// stay on screen.
-					this.Invalidate(new Region(expandedneedlepath));
+					Region NeedleRegion = new Region(expandedneedlepath);
+					this.Invalidate(NeedleRegion);
+					NeedleRegion.Dispose();
 					CalculateNeedleRect();
-					this.Invalidate(new Region(expandedneedlepath));
+					NeedleRegion = new Region(expandedneedlepath);
+					this.Invalidate(NeedleRegion);
+					NeedleRegion.Dispose();
 				}
 
 				// The event fires after the repaint request, so handlers that read Value see the
@@ -453,9 +458,10 @@ namespace Prinelix.LinearGauge
 		{
 			float GraphWidth = this.Width - this.Spacings.Left - this.Spacings.Right;
 			float GraphHeight = this.Height - m_Spacings.Top - this.Spacings.Bottom;
-			// Pixel distance from the gauge's left edge to the zero point. For example, with
-			// MinValue -50, MaxValue 50 and a gauge width of 380, it is 50 / 100 * 380 = 190.
-			float Adjustment = System.Math.Abs(m_Min) / (m_Max - m_Min) * (this.Width - this.Spacings.Left - this.Spacings.Right);
+			// Pixel distance from the gauge's left edge to the zero point, negative when MinValue
+			// is positive. For example, with MinValue -50, MaxValue 50 and a gauge width of 380,
+			// it is 50 / 100 * 380 = 190.
+			float Adjustment = -m_Min / (m_Max - m_Min) * (this.Width - this.Spacings.Left - this.Spacings.Right);
 			RectangleF GraphRect = new RectangleF(m_Spacings.Left, m_Spacings.Top, GraphWidth, GraphHeight);
 			// Left edge of the needle, which is centred on the value's position. Continuing the
 			// example with Spacings Left 10, Value 0 and a needle width of 6: 0 + 10 - 3 + 190 =
@@ -847,12 +853,12 @@ namespace Prinelix.LinearGauge
 
 			if (m_Type == Types.Bar)
 			{
-				// The bar grows from the zero point, or from the left edge when MinValue is 0. A
-				// negative value extends it to the left of zero.
-				float Adjustment = System.Math.Abs(m_Min) / (m_Max - m_Min) * GraphRect.Width;
+				// The bar grows from the zero point, or from the left edge when MinValue is 0 or
+				// more. A negative value extends it to the left of zero.
+				float Adjustment = System.Math.Max(-m_Min, 0) / (m_Max - m_Min) * GraphRect.Width;
 				// For example, with MinValue -50, MaxValue 50, a width of 380 and Value -25, the
 				// width is 95 and the bar starts at 10 + 190 - 95 = 105.
-				float Width = System.Math.Abs(m_Value) / (m_Max - m_Min) * GraphRect.Width;
+				float Width = System.Math.Abs(m_Value - System.Math.Max(m_Min, 0)) / (m_Max - m_Min) * GraphRect.Width;
 				float Height = GraphHeight * m_BarFormat.m_ThicknessPct;
 				float YPos = m_Spacings.Top + GraphRect.Height / 2 - Height / 2; 
 				float XPos = m_Spacings.Left + Adjustment;
@@ -1033,7 +1039,9 @@ namespace Prinelix.LinearGauge
 					XPos = GraphRect.Left + GraphRect.Width / 2 - g.MeasureString(m_HeaderText, m_HeaderTextFormat.Font).Width / 2;
 				}
 					
-				g.DrawString(m_HeaderText, m_HeaderTextFormat.Font, new SolidBrush(m_HeaderTextFormat.Color), XPos, 3);
+				SolidBrush HeaderBrush = new SolidBrush(m_HeaderTextFormat.Color);
+				g.DrawString(m_HeaderText, m_HeaderTextFormat.Font, HeaderBrush, XPos, 3);
+				HeaderBrush.Dispose();
 			}
 
 			if (m_FooterText != "" && m_FooterTextFormat.Visible)
@@ -1055,7 +1063,9 @@ namespace Prinelix.LinearGauge
 					
 				// The footer's baseline area ends 3 pixels above the bottom edge, measured from
 				// the text's rendered height.
-				g.DrawString(m_FooterText, m_FooterTextFormat.Font, new SolidBrush(m_FooterTextFormat.Color), XPos, this.Height - StringHeight - 3);
+				SolidBrush FooterBrush = new SolidBrush(m_FooterTextFormat.Color);
+				g.DrawString(m_FooterText, m_FooterTextFormat.Font, FooterBrush, XPos, this.Height - StringHeight - 3);
+				FooterBrush.Dispose();
 			}
 
 			// Anti-aliasing is turned off before the border so that the 1-pixel lines are drawn

@@ -131,9 +131,9 @@ namespace Prinelix.LinearGauge
         }
 
         /// <summary>
-        /// The stored default is 0.8f, so the property reads 80 although the attribute declares 40.
+        /// The stored default is 0.8f, so the property reads 80, the value the attribute declares.
         /// </summary>
-        [DefaultValueAttribute(40)]
+        [DefaultValueAttribute(80)]
         [DescriptionAttribute("############")]
         [CategoryAttribute("#######")]
         public int LengthPct

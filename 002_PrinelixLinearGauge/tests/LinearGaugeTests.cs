@@ -93,6 +93,28 @@ namespace PrinelixLinearGauge.Tests
         }
 
         [Fact]
+        public void PositiveMinValueStartsBarAndNeedleAtTheLeftEdge()
+        {
+            // With the range 20..100, Value 50 stands at x 15 + 30 / 80 * 370 = 154 and the
+            // major ticks at 15, 107, 200, 292 and 385.
+            LinearGauge bar = new LinearGauge();
+            bar.MinValue = 20;
+            bar.Value = 50;
+            LinearGauge needle = new LinearGauge();
+            needle.Type = Types.Needle;
+            needle.MinValue = 20;
+            needle.Value = 50;
+
+            using (Bitmap barImage = Draw(bar))
+            using (Bitmap needleImage = Draw(needle))
+            {
+                Assert.True(HasBlue(barImage, 50));
+                Assert.False(HasBlue(barImage, 250));
+                Assert.True(HasBlue(needleImage, 154));
+            }
+        }
+
+        [Fact]
         public void WiderNeedleFormatDrawsAWiderNeedle()
         {
             LinearGauge needle = new LinearGauge();
