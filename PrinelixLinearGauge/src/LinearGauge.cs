@@ -290,7 +290,7 @@ namespace Prinelix.LinearGauge
 					// Left edge of the changed strip, taken from the smaller of the old and new
 					// values. For example, with MinValue 0, MaxValue 100, width 400, Spacings Left
 					// and Right of 10 and a change from 20 to 50: 20 / 100 * 380 + 10 = 86.
-					float XPosValue = (float)System.Math.Min(m_Value, PrevValue) / (m_Max - m_Min) * (this.Width - this.Spacings.Left - this.Spacings.Right) + this.Spacings.Left;
+					float XPosValue = System.Math.Min(m_Value, PrevValue) / (m_Max - m_Min) * (this.Width - this.Spacings.Left - this.Spacings.Right) + this.Spacings.Left;
 					// Top of the bar: the vertical centre of the gauge area, less half the bar
 					// thickness, where the thickness is a fraction of the gauge height.
 					float YPosValue = m_Spacings.Top + (this.Height - m_Spacings.Top - this.Spacings.Bottom) / 2 - (this.Height - m_Spacings.Top - this.Spacings.Bottom) * m_BarFormat.m_ThicknessPct / 2;
@@ -610,23 +610,23 @@ namespace Prinelix.LinearGauge
 						// Zoom keeps the image's aspect ratio. For example, a 100x50 image in a
 						// 400x72 control gives 0.5 against 0.18, so the height is filled: 72 high
 						// by 144 wide, centred at x 128.
-						float ImageRatio = ((float)this.BackgroundImage.Height) / ((float)this.BackgroundImage.Width);
-						float ControlRatio = ((float)this.Height) / ((float)this.Width);
+						float ImageRatio = (float)this.BackgroundImage.Height / this.BackgroundImage.Width;
+						float ControlRatio = (float)this.Height / this.Width;
 						if (ImageRatio < ControlRatio)
 						{
 							NewWidth = this.Width;
 							NewHeight = NewWidth * ImageRatio;
 							XPos = 0;
-							YPos = (int)(this.Height / 2 - (float)NewHeight / 2);
+							YPos = (int)(this.Height / 2 - NewHeight / 2);
 						}
 						else
 						{
 							NewHeight = this.Height;
 							NewWidth = NewHeight / ImageRatio;
-							XPos = (int)(this.Width / 2 - (float)NewWidth / 2);
+							XPos = (int)(this.Width / 2 - NewWidth / 2);
 							YPos = 0;
 						}
-						g.DrawImage(this.BackgroundImage, (float)XPos, (float)YPos, NewWidth, NewHeight);
+						g.DrawImage(this.BackgroundImage, XPos, YPos, NewWidth, NewHeight);
 						break;
 				}
 			}
@@ -875,7 +875,7 @@ namespace Prinelix.LinearGauge
 					Brush BarBrush;
 					// Opacity becomes the alpha of both gradient colours. The colour runs top to
 					// bottom, from the highlight colour to the main colour.
-					BarBrush = new LinearGradientBrush(BarRect, Color.FromArgb((int)m_BarFormat.Opacity, (int)m_BarFormat.HighlightColor.R, (int)m_BarFormat.HighlightColor.G, (int)m_BarFormat.HighlightColor.B), Color.FromArgb((int)m_BarFormat.Opacity, (int)m_BarFormat.Color.R, (int)m_BarFormat.Color.G, (int)m_BarFormat.Color.B), 90f);
+					BarBrush = new LinearGradientBrush(BarRect, Color.FromArgb(m_BarFormat.Opacity, m_BarFormat.HighlightColor.R, m_BarFormat.HighlightColor.G, m_BarFormat.HighlightColor.B), Color.FromArgb(m_BarFormat.Opacity, m_BarFormat.Color.R, m_BarFormat.Color.G, m_BarFormat.Color.B), 90f);
 					g.FillRectangle(BarBrush, BarRect);
 					BarBrush.Dispose();
 				}
@@ -885,8 +885,8 @@ namespace Prinelix.LinearGauge
 				Brush NeedleBrush = null;
 				Color HighlightColor, MainColor;
 			
-				HighlightColor = Color.FromArgb((int)m_NeedleFormat.Opacity, (int)m_NeedleFormat.HighlightColor.R, (int)m_NeedleFormat.HighlightColor.G, (int)m_NeedleFormat.HighlightColor.B);
-				MainColor = Color.FromArgb((int)m_NeedleFormat.Opacity, (int)m_NeedleFormat.Color.R, (int)m_NeedleFormat.Color.G, (int)m_NeedleFormat.Color.B);
+				HighlightColor = Color.FromArgb(m_NeedleFormat.Opacity, m_NeedleFormat.HighlightColor.R, m_NeedleFormat.HighlightColor.G, m_NeedleFormat.HighlightColor.B);
+				MainColor = Color.FromArgb(m_NeedleFormat.Opacity, m_NeedleFormat.Color.R, m_NeedleFormat.Color.G, m_NeedleFormat.Color.B);
 				// The brush spans needlerect from left to right. The ColorBlend below overrides
 				// its two-colour ramp.
 				NeedleBrush = new LinearGradientBrush(needlerect, HighlightColor, MainColor, 0f);
