@@ -283,7 +283,7 @@ Partial Class Form_sdmon
         Me.DataGridViewTextBoxColumn18 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn19 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn20 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.GroupBox_falgmaptable = New System.Windows.Forms.GroupBox()
+        Me.GroupBox_flagmaptable = New System.Windows.Forms.GroupBox()
         Me.Flag_mapsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Flag_mapsTableAdapter = New SDmon.sdmon_databaseDataSetTableAdapters.flag_mapsTableAdapter()
         Me.Flag_mapsDataGridView = New System.Windows.Forms.DataGridView()
@@ -579,7 +579,7 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel_livedata.SuspendLayout()
         Me.GroupBox_funcruntime.SuspendLayout()
         Me.GroupBoxflagstable.SuspendLayout()
-        Me.GroupBox_falgmaptable.SuspendLayout()
+        Me.GroupBox_flagmaptable.SuspendLayout()
         Me.GroupBox_logsettings.SuspendLayout()
         Me.TableLayoutPanel5.SuspendLayout()
         Me.TableLayoutPanel7.SuspendLayout()
@@ -741,7 +741,7 @@ Partial Class Form_sdmon
         Me.Tab_tables.Controls.Add(Me.GroupBox_funcfactors)
         Me.Tab_tables.Controls.Add(Me.GroupBox_funcruntime)
         Me.Tab_tables.Controls.Add(Me.GroupBoxflagstable)
-        Me.Tab_tables.Controls.Add(Me.GroupBox_falgmaptable)
+        Me.Tab_tables.Controls.Add(Me.GroupBox_flagmaptable)
         Me.Tab_tables.AutoScroll = True
         Me.Tab_tables.Location = New System.Drawing.Point(4, 22)
         Me.Tab_tables.Name = "Tab_tables"
@@ -2930,16 +2930,16 @@ Partial Class Form_sdmon
         Me.DataGridViewTextBoxColumn20.HeaderText = "val_1"
         Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
         '
-        'GroupBox_falgmaptable
+        'GroupBox_flagmaptable
         '
-        Me.GroupBox_falgmaptable.Controls.Add(Me.Flag_mapsDataGridView)
-        Me.GroupBox_falgmaptable.Controls.Add(Me.Button_commitflag_maps)
-        Me.GroupBox_falgmaptable.Controls.Add(Me.Button_refreshflags_maps)
-        Me.GroupBox_falgmaptable.Location = New System.Drawing.Point(658, 438)
-        Me.GroupBox_falgmaptable.Name = "GroupBox_falgmaptable"
-        Me.GroupBox_falgmaptable.Size = New System.Drawing.Size(320, 210)
-        Me.GroupBox_falgmaptable.TabIndex = 8
-        Me.GroupBox_falgmaptable.Text = "Flag maps"
+        Me.GroupBox_flagmaptable.Controls.Add(Me.Flag_mapsDataGridView)
+        Me.GroupBox_flagmaptable.Controls.Add(Me.Button_commitflag_maps)
+        Me.GroupBox_flagmaptable.Controls.Add(Me.Button_refreshflags_maps)
+        Me.GroupBox_flagmaptable.Location = New System.Drawing.Point(658, 438)
+        Me.GroupBox_flagmaptable.Name = "GroupBox_flagmaptable"
+        Me.GroupBox_flagmaptable.Size = New System.Drawing.Size(320, 210)
+        Me.GroupBox_flagmaptable.TabIndex = 8
+        Me.GroupBox_flagmaptable.Text = "Flag maps"
         '
         'Flag_mapsBindingSource
         '
@@ -5323,8 +5323,8 @@ Partial Class Form_sdmon
         Me.TableLayoutPanel5.PerformLayout()
         Me.GroupBox_logsettings.ResumeLayout(False)
         Me.GroupBox_logsettings.PerformLayout()
-        Me.GroupBox_falgmaptable.ResumeLayout(False)
-        Me.GroupBox_falgmaptable.PerformLayout()
+        Me.GroupBox_flagmaptable.ResumeLayout(False)
+        Me.GroupBox_flagmaptable.PerformLayout()
         Me.GroupBoxflagstable.ResumeLayout(False)
         Me.GroupBoxflagstable.PerformLayout()
         Me.GroupBox_funcruntime.ResumeLayout(False)

@@ -85,7 +85,7 @@ Partial Class Form_sdmon
     Friend WithEvents DataGridViewTextBoxColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents GroupBox_falgmaptable As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox_flagmaptable As System.Windows.Forms.GroupBox
     Friend WithEvents Flag_mapsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Flag_mapsTableAdapter As SDmon.sdmon_databaseDataSetTableAdapters.flag_mapsTableAdapter
     Friend WithEvents Flag_mapsDataGridView As System.Windows.Forms.DataGridView
